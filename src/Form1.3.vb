@@ -277,15 +277,15 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub 終了ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 終了ToolStripMenuItem.Click
+    Private Sub 終了ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 終了ToolStripMenuItem.Click, 終了ToolStripBtn.Click
         Me.Close()
     End Sub
 
-    Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
+    Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click, バージョン情報ToolStripBtn.Click
         Dialog1.ShowDialog()
     End Sub
 
-    Private Sub LED消費電力設定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LED消費電力設定ToolStripMenuItem.Click
+    Private Sub LED消費電力設定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LED消費電力設定ToolStripMenuItem.Click, ToolStripButton1.Click
         Settei1.ShowDialog()
         Lbl_haku60type.Text = "× " + Str(My.Settings.haku60type) + "W"
         Lbl_haku100type.Text = "× " + Str(My.Settings.haku100type) + "W"
@@ -315,7 +315,7 @@ Partial Public Class Form1
         Btn1_Click(0, a)
     End Sub
 
-    Private Sub 検索ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 検索ToolStripMenuItem.Click
+    Private Sub 検索ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 検索ToolStripMenuItem.Click, 検索ToolStripBtn.Click
         ' Opens the address held in My.Settings.HomePage with the shell's default handler.
         System.Diagnostics.Process.Start(My.Settings.HomePage)
     End Sub
