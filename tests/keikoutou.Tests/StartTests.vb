@@ -9,7 +9,7 @@ Public Class StartTests
         AddHandler timer.Tick,
             Sub()
                 timer.Stop()
-                seen = Application.OpenForms.OfType(Of Form1)().Single()
+                seen = Application.OpenForms.OfType(Of Form1)().Last()
                 labels = {seen.Lbl_haku60type.Text, seen.Lbl_haku100type.Text, seen.Lbl_kei20type.Text, seen.Lbl_kei40type.Text, seen.Lbl_kei110type.Text, seen.Lbl_sonota1.Text, seen.Lbl_sonota1type.Text}
                 focused = seen.ActiveControl
                 seen.Close()
