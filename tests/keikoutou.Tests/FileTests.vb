@@ -25,9 +25,7 @@ Public Class FileTests
 
     <Fact>
     Sub Clear_EmptiesInputsAndNameAndResultsReadZero()
-        Dim f = ShowForm1()
-        Fill(f, "site", {"1", "2", "3", "4", "5", "6"}, "8", "25", "27")
-        f.Btn1.PerformClick()
+        Dim f = ShowCalculated()
         f.Btn2.PerformClick()
         Assert.Equal(New String(9) {}.Select(Function(x) "").ToArray(), Inputs(f))
         Assert.Equal({"0", "0", "0", "0", "0", "0", "0", "0"}, Results(f))
@@ -36,9 +34,7 @@ Public Class FileTests
 
     <Fact>
     Sub SaveThenOpen_WritesTenLinesAndBringsInputsAndResultsBack()
-        Dim f = ShowForm1()
-        Fill(f, "site", {"1", "2", "3", "4", "5", "6"}, "8", "25", "27")
-        f.Btn1.PerformClick()
+        Dim f = ShowCalculated()
         Dim calculated = Results(f)
         Dim file = TempLls()
         Answer(Sub() f.名前を付けて保存ToolStripMenuItem.PerformClick(), Sub(d) ChooseFile(d, file))

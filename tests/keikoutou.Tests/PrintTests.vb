@@ -4,9 +4,7 @@ Public Class PrintTests
 
     <Fact>
     Sub Print_ReportIsOnePageDrawnWithoutError()
-        Dim f = ShowForm1()
-        Fill(f, "site", {"1", "2", "3", "4", "5", "6"}, "8", "25", "27")
-        f.Btn1.PerformClick()
+        Dim f = ShowCalculated()
         ' The page goes to a preview controller rather than to paper, through the print dialog.
         Dim controller As New PreviewPrintController()
         f.PrintDocument1.PrintController = controller

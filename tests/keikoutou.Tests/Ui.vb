@@ -13,6 +13,14 @@ Module Ui
         Return f
     End Function
 
+    ' Form1 with every row, the hours, days and price filled in, and 計算 clicked.
+    Function ShowCalculated() As Form1
+        Dim f = ShowForm1()
+        Fill(f, "site", {"1", "2", "3", "4", "5", "6"}, "8", "25", "27")
+        f.Btn1.PerformClick()
+        Return f
+    End Function
+
     Sub Fill(ByVal f As Form1, ByVal name As String, ByVal counts As String(), ByVal hours As String, ByVal days As String, ByVal price As String)
         f.TBoxName.Text = name
         Dim boxes = {f.TBox10, f.TBox20, f.TBox30, f.TBox40, f.TBox50, f.TBox60}
