@@ -27,7 +27,7 @@ Public Class FileTests
     Sub Clear_EmptiesInputsAndNameAndResultsReadZero()
         Dim f = ShowCalculated()
         f.Btn2.PerformClick()
-        Assert.Equal(New String(9) {}.Select(Function(x) "").ToArray(), Inputs(f))
+        Assert.Equal(Enumerable.Repeat("", 10), Inputs(f))
         Assert.Equal({"0", "0", "0", "0", "0", "0", "0", "0"}, Results(f))
         f.Close()
     End Sub
