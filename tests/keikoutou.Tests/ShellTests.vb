@@ -1,46 +1,56 @@
 Imports System.IO
 
-' The web page and the logo link go out through the shell, to stubs/xdg-open on PATH, which logs
-' each address it is asked to open. Mono 6.8 (Debian 12) finds xdg-open but never starts it, and
-' Process.Start ends in "Cannot find the specified file", so these wait for a Mono that does.
+' The web page and the logo link go out through Process.Start. Mono starts a name that is an
+' executable file, given its full path or found on PATH, so each test hands it a small script
+' that records that it ran.
 Public Class ShellTests
 
-    Private Const MonoShellExecute = "Mono 6.8 never starts the xdg-open that its shell-execute finds"
-
-    Private Shared Function Opened(ByVal act As Action) As String
-        Dim root = New DirectoryInfo(AppContext.BaseDirectory)
-        Do Until Directory.Exists(Path.Combine(root.FullName, "stubs"))
-            root = root.Parent
-        Loop
-        Environment.SetEnvironmentVariable("PATH", Path.Combine(root.FullName, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
-        Dim log = Path.GetTempFileName()
-        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
-        act()
-        Dim waited = Stopwatch.StartNew()
-        Do While New FileInfo(log).Length = 0 AndAlso waited.Elapsed.TotalSeconds < 10
-            Threading.Thread.Sleep(100)
-        Loop
-        Return File.ReadAllText(log)
+    Private Shared Function Script(ByVal name As String) As String
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Dim file = Path.Combine(folder, name)
+        IO.File.WriteAllText(file, "#!/bin/sh" & vbLf & "echo ran > ""$(dirname ""$0"")/ran""" & vbLf)
+        Process.Start("chmod", "+x """ & file & """").WaitForExit()
+        Return file
     End Function
 
-    <Fact(Skip:=MonoShellExecute)>
+    Private Shared Function Ran(ByVal script As String) As Boolean
+        Dim record = Path.Combine(Path.GetDirectoryName(script), "ran")
+        Dim waited = Stopwatch.StartNew()
+        Do Until IO.File.Exists(record) OrElse waited.Elapsed.TotalSeconds > 10
+            Threading.Thread.Sleep(100)
+        Loop
+        Return IO.File.Exists(record)
+    End Function
+
+    <Fact>
     Sub WebPage_ToolbarButtonOpensHomePage()
         Dim f = ShowForm1()
-        Global.keikoutou.My.MySettings.Default.HomePage = "http://localhost/led-test"
+        Dim page = Script("page")
+        Global.keikoutou.My.MySettings.Default.HomePage = page
         Try
-            Assert.Equal("http://localhost/led-test" & vbLf, Opened(Sub() f.検索ToolStripBtn.PerformClick()))
+            f.検索ToolStripBtn.PerformClick()
+            Assert.True(Ran(page))
         Finally
             Global.keikoutou.My.MySettings.Default.Reload()
             f.Close()
         End Try
     End Sub
 
-    <Fact(Skip:=MonoShellExecute)>
+    <Fact>
     Sub LogoLink_ClickOnLogoOpensVendorAddress()
         Dim f = ShowForm1()
-        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Assert.Equal("www.lighting-vendor.example" & vbLf, Opened(Sub() click.Invoke(f.PictureBox3, {EventArgs.Empty})))
-        f.Close()
+        Dim vendor = Script("www.lighting-vendor.example")
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", IO.Path.GetDirectoryName(vendor) & ":" & path)
+        Try
+            Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            click.Invoke(f.PictureBox3, {EventArgs.Empty})
+            Assert.True(Ran(vendor))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+            f.Close()
+        End Try
     End Sub
 
 End Class
