@@ -356,41 +356,44 @@ Partial Public Class Form1
     Private Sub 開くToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem.Click
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             ' A file with fewer than ten lines makes LineInput throw at end of file, and the boxes
-            ' already read keep their new values.
+            ' already read keep their new values; the file is closed all the same.
             Dim myFile As String = OpenFileDialog1.FileName
             ' ファイル名を取得する
             Dim newfile As Integer = FreeFile()
             'フリーのファイル番号を返す
             'ファイルを開く
             FileOpen(newfile, myFile, OpenMode.Input)
-            ' ファイルデータを読み込む
-            Dim temp As String
+            Try
+                ' ファイルデータを読み込む
+                Dim temp As String
 
-            'ファイルデータを１行ずつ読み込む
-            temp = LineInput(newfile)
-            TBoxName.Text = temp
-            temp = LineInput(newfile)
-            TBox10.Text = temp
-            temp = LineInput(newfile)
-            TBox20.Text = temp
-            temp = LineInput(newfile)
-            TBox30.Text = temp
-            temp = LineInput(newfile)
-            TBox40.Text = temp
-            temp = LineInput(newfile)
-            TBox50.Text = temp
-            temp = LineInput(newfile)
-            TBox60.Text = temp
+                'ファイルデータを１行ずつ読み込む
+                temp = LineInput(newfile)
+                TBoxName.Text = temp
+                temp = LineInput(newfile)
+                TBox10.Text = temp
+                temp = LineInput(newfile)
+                TBox20.Text = temp
+                temp = LineInput(newfile)
+                TBox30.Text = temp
+                temp = LineInput(newfile)
+                TBox40.Text = temp
+                temp = LineInput(newfile)
+                TBox50.Text = temp
+                temp = LineInput(newfile)
+                TBox60.Text = temp
 
-            temp = LineInput(newfile)
-            TBoxD0.Text = temp
-            temp = LineInput(newfile)
-            TBoxM0.Text = temp
-            temp = LineInput(newfile)
-            TBoxR0.Text = temp
+                temp = LineInput(newfile)
+                TBoxD0.Text = temp
+                temp = LineInput(newfile)
+                TBoxM0.Text = temp
+                temp = LineInput(newfile)
+                TBoxR0.Text = temp
 
-            'ファイルを閉じる
-            FileClose()
+            Finally
+                'ファイルを閉じる
+                FileClose()
+            End Try
             ' Loading only fills the input boxes, so the results are recomputed here.
             Btn1_Click(0, a)
         End If
