@@ -251,6 +251,8 @@ Partial Public Class Form1
         e.Graphics.DrawString(TBoxN2.Text + "円", fnt2, Brushes.Black, 500 - e.Graphics.MeasureString(TBoxN2.Text, fnt2).Width, 800)
         e.Graphics.DrawString(TBoxN3.Text + "円", fnt2, Brushes.Black, 650 - e.Graphics.MeasureString(TBoxN3.Text, fnt2).Width, 800)
 
+        fnt.Dispose()
+        fnt2.Dispose()
 
     End Sub
 
