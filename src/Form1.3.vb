@@ -151,6 +151,8 @@ Partial Public Class Form1
         'デバイスコンテキストの解放
         g.ReleaseHdc(hdc)
         mg.ReleaseHdc(mhdc)
+        g.Dispose()
+        mg.Dispose()
     End Sub
 
     ''' <summary>
