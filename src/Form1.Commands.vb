@@ -147,7 +147,7 @@ Partial Public Class Form1
         ' drawing; each GetHdc is paired with a ReleaseHdc below.
         Dim mhdc As IntPtr = mg.GetHdc()
         'hdcのデバイスコンテキストをmhdcコピー
-        BitBlt(mhdc, 0, 0, PictureBox3.ClientRectangle.Width, PictureBox3.ClientRectangle.Height, hdc, 0, 0, 13369376)
+        BitBlt(mhdc, 0, 0, PictureBox3.ClientRectangle.Width, PictureBox3.ClientRectangle.Height, hdc, 0, 0, CopyPixelOperation.SourceCopy)
         'デバイスコンテキストの解放
         g.ReleaseHdc(hdc)
         mg.ReleaseHdc(mhdc)
