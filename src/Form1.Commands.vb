@@ -369,30 +369,18 @@ Partial Public Class Form1
             FileOpen(newfile, myFile, OpenMode.Input)
             Try
                 ' ファイルデータを読み込む
-                Dim temp As String
-
                 'ファイルデータを１行ずつ読み込む
-                temp = LineInput(newfile)
-                TBoxName.Text = temp
-                temp = LineInput(newfile)
-                TBox10.Text = temp
-                temp = LineInput(newfile)
-                TBox20.Text = temp
-                temp = LineInput(newfile)
-                TBox30.Text = temp
-                temp = LineInput(newfile)
-                TBox40.Text = temp
-                temp = LineInput(newfile)
-                TBox50.Text = temp
-                temp = LineInput(newfile)
-                TBox60.Text = temp
+                TBoxName.Text = LineInput(newfile)
+                TBox10.Text = LineInput(newfile)
+                TBox20.Text = LineInput(newfile)
+                TBox30.Text = LineInput(newfile)
+                TBox40.Text = LineInput(newfile)
+                TBox50.Text = LineInput(newfile)
+                TBox60.Text = LineInput(newfile)
 
-                temp = LineInput(newfile)
-                TBoxD0.Text = temp
-                temp = LineInput(newfile)
-                TBoxM0.Text = temp
-                temp = LineInput(newfile)
-                TBoxR0.Text = temp
+                TBoxD0.Text = LineInput(newfile)
+                TBoxM0.Text = LineInput(newfile)
+                TBoxR0.Text = LineInput(newfile)
 
             Finally
                 'ファイルを閉じる
