@@ -67,8 +67,8 @@ Partial Public Class Form1
         ' Round here is System.Math.Round, which rounds halves to even: 2880.5 becomes 2880 and
         ' 2881.5 becomes 2882. The difference and yearly figures below are built from these
         ' rounded text values, not from yen1 and yen2.
-        TBoxR1.Text = CStr(Round(yen1, 0))
-        TBoxR2.Text = CStr(Round(yen2, 0))
+        TBoxR1.Text = Round(yen1, 0)
+        TBoxR2.Text = Round(yen2, 0)
         TBoxR3.Text = Val(TBoxR1.Text) - Val(TBoxR2.Text)
 
         ' 年間の電気料金
