@@ -79,58 +79,58 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TBoxName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBoxName.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub Btn1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn1.Click
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     ''' <summary>
     ''' Leaving any input box recalculates, so results follow edits without pressing Btn1.
     ''' </summary>
     Private Sub TBox10_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBox10.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub TBox20_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBox20.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub TBox30_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBox30.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub TBox40_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBox40.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub TBox50_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBox50.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub TBox60_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBox60.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub TBoxD0_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBoxD0.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub TBoxM0_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBoxM0.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub TBoxR0_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBoxR0.LostFocus
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub Btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn2.Click
-        新規作成ToolStripMenuItem_Click_1(0, a)
+        新規作成ToolStripMenuItem_Click_1(sender, e)
     End Sub
 
     Private Sub PrintButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
-        印刷ToolStripMenuItem_Click(0, a)
+        印刷ToolStripMenuItem_Click(sender, e)
     End Sub
 
     '印刷範囲のスクリーンショット作成
@@ -300,23 +300,23 @@ Partial Public Class Form1
         Lbl_sonota1.Text = "× " + Str(My.Settings.sonota1) + "W"
         ' The settings dialog may have changed the wattages, so labels and all results are
         ' refreshed; this runs however the dialog was closed.
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
     Private Sub 新規作成ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規作成ToolStripMenuItem.Click
-        TBox10.Text = a
-        TBox20.Text = a
-        TBox30.Text = a
-        TBox40.Text = a
-        TBox50.Text = a
-        TBox60.Text = a
+        TBox10.Text = ""
+        TBox20.Text = ""
+        TBox30.Text = ""
+        TBox40.Text = ""
+        TBox50.Text = ""
+        TBox60.Text = ""
 
-        TBoxD0.Text = a
-        TBoxM0.Text = a
-        TBoxR0.Text = a
+        TBoxD0.Text = ""
+        TBoxM0.Text = ""
+        TBoxR0.Text = ""
 
-        TBoxName.Text = a
+        TBoxName.Text = ""
         ' Recomputes so the result boxes match the cleared inputs.
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
     End Sub
 
     Private Sub 検索ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 検索ToolStripMenuItem.Click, 検索ToolStripBtn.Click
@@ -387,12 +387,12 @@ Partial Public Class Form1
                 FileClose()
             End Try
             ' Loading only fills the input boxes, so the results are recomputed here.
-            Btn1_Click(0, a)
+            Btn1_Click(sender, e)
         End If
     End Sub
 
     Private Sub TBox620_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs)
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
         Btn1.Focus()
 
     End Sub
@@ -402,28 +402,28 @@ Partial Public Class Form1
     End Sub
 
     Private Sub 再計算ToolStripBtn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 再計算ToolStripBtn.Click
-        Btn1_Click(0, a)
+        Btn1_Click(sender, e)
         Btn1.Focus()
     End Sub
 
     Private Sub 新規作成ToolStripBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規作成ToolStripBtn.Click
-        新規作成ToolStripMenuItem_Click_1(0, a)
+        新規作成ToolStripMenuItem_Click_1(sender, e)
     End Sub
 
     Private Sub 開くToolStripBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripBtn.Click
-        開くToolStripMenuItem_Click(0, a)
+        開くToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub 名前を付けて保存ToolStripBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 名前を付けて保存ToolStripBtn.Click
-        名前を付けて保存ToolStripMenuItem_Click(0, a)
+        名前を付けて保存ToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub 印刷ToolStripBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印刷ToolStripBtn.Click
-        印刷ToolStripMenuItem_Click(0, a)
+        印刷ToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub 印刷プレビューToolStripBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印刷プレビューToolStripBtn.Click
-        印刷プレビューToolStripMenuItem_Click_1(0, a)
+        印刷プレビューToolStripMenuItem_Click_1(sender, e)
     End Sub
 
 

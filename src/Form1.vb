@@ -112,7 +112,6 @@ Partial Public Class Form1
     ''' </summary>
     Dim yen1 As Decimal
     Dim yen2 As Decimal
-    Dim a
 
     Private memoryImage As Bitmap
 
