@@ -48,8 +48,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TBox11_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBox11.GotFocus
-        ' Any time TBox11 gains focus, by click, Tab or Enter, focus moves straight to the menu
-        ' strip, so Enter-driven traversal stops at the menu.
+        ' TBox11 is read-only and out of the tab order, so only a click gives it focus; focus then
+        ' moves straight to the menu strip.
         Menu1.Focus()
     End Sub
 
